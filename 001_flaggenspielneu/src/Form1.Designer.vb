@@ -535,6 +535,7 @@ Partial Class Form1
         Controls.Add(Pic1)
         Controls.Add(Pic0)
         Controls.Add(MnuSpiel)
+        KeyPreview = True
         MainMenuStrip = MnuSpiel
         MaximizeBox = False
         MinimizeBox = False

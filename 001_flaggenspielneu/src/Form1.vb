@@ -284,10 +284,14 @@ Public Class Form1
     End Sub
 
     Private Sub StarteEinNeuesSpiel()
-        ' StarteSpiel runs before the counters are reset. Setting intKlicks to 0 also drops a
-        ' half-finished turn.
+        ' StarteSpiel runs before the counters are reset. Setting intKlicks to 0 and stopping the
+        ' timers also drops a half-finished turn or preview.
+        Timer1.Stop()
+        Timer2.Stop()
+        Timer3.Stop()
         StarteSpiel()
         ZeichneGrueneFelder()
+        GibKlicksFrei()
         CmdVorschau.Enabled = True      'Vorschau-Schutz
         MnuVorschau.Enabled = True      'Vorschau-Schutz
         intVersuche = 0
@@ -345,6 +349,14 @@ Public Class Form1
 
     Private Sub MnuVorschau_Click(sender As Object, e As EventArgs) Handles MnuVorschau.Click
         ZeigeVorschau()
+    End Sub
+
+    Private Sub MnuSpielNeu_Click(sender As Object, e As EventArgs) Handles MnuSpielNeu.Click
+        StarteEinNeuesSpiel()
+    End Sub
+
+    Private Sub MnuSpielEnde_Click(sender As Object, e As EventArgs) Handles MnuSpielEnde.Click
+        BeendeDasSpiel()
     End Sub
 
     Private Sub SoundEinstellungen()

@@ -263,6 +263,7 @@ Partial Class Form1
         Me.Controls.Add(Me.CmdNeu)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.CmdEnde)
+        Me.KeyPreview = True
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "Form1"

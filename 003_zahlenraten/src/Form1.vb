@@ -205,7 +205,7 @@ Public Class Form1
 
             ' Background play returns at once. If the file is missing, the error is ignored and no
             ' sound plays.
-            My.Computer.Audio.Play("TADA.WAY", AudioPlayMode.Background)
+            My.Computer.Audio.Play("TADA.WAV", AudioPlayMode.Background)
 
         Catch ex As Exception
 
