@@ -121,8 +121,8 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Match path: after 0.5 s the pair is removed. ProbeEnde then either counts the attempt or
-    ''' ends the game.
+    ''' Match path: after 0.5 s the pair is removed. ProbeEnde then counts the attempt and, once
+    ''' no tile is left, ends the game.
     ''' </summary>
     Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
         Timer2.Stop()
@@ -258,6 +258,8 @@ Public Class Form1
         If intZaehler < 24 Then         'Wenn nicht alle unsichtbar, übergeordnetes Sub aufrufen
             Call AuswertungBilder()
         Else
+            intVersuche += 1
+            LblVersuche.Text = intVersuche.ToString
             MessageBox.Show("Du hast " & intVersuche.ToString & " Versuche benötigt!", "Flaggenspiel")
             CmdNeu.Enabled = True
             LblInfo.Text = "Klicke auf >Neues Spiel<," & vbCrLf & "falls Du noch einmal spielen möchtest."

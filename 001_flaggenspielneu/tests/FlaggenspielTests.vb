@@ -66,8 +66,8 @@ Public Class FlaggenspielTests
     Public Sub Letztes_Paar_beendet_das_Spiel_mit_der_Zahl_der_Versuche()
         Dim frm = ZeigeForm1()
         SpieleAllePaare()
-        Assert.Equal("Du hast 11 Versuche benötigt!", Meldung)
-        Assert.Equal("11", frm.LblVersuche.Text)
+        Assert.Equal("Du hast 12 Versuche benötigt!", Meldung)
+        Assert.Equal("12", frm.LblVersuche.Text)
         Assert.Contains(">Neues Spiel<", frm.LblInfo.Text)
     End Sub
 
