@@ -60,6 +60,7 @@ Module Fensterhilfe
         Dim args As Object() = {nachricht}
         GetType(Control).GetMethod("ProcessKeyMessage", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, args)
     End Sub
+
     ''' <summary>
     ''' Whether aktion reads TADA.WAV from the working folder, as playing it does: the file's last
     ''' access time is set back three days first, and reading it moves it on.
@@ -72,6 +73,7 @@ Module Fensterhilfe
         Warte(300)
         Return IO.File.GetLastAccessTime("TADA.WAV") > vorher
     End Function
+
     ''' <summary>
     ''' Runs the program's own start; once its window is up, pruefe looks at it and closes it.
     ''' pruefe must not throw: it runs inside the program's message loop.
