@@ -362,7 +362,8 @@ Public Class Form1
     End Sub
 
     Private Sub SoundEinstellungen()
-        ' Either menu item flips the setting, so the two check marks always stay opposite.
+        ' Flips the setting. Each menu item calls it only while its own item is unchecked, so
+        ' choosing the current setting changes nothing and the two check marks stay opposite.
         If MnuSoundAn.Checked = True Then
             MnuSoundAn.Checked = False
             MnuSoundAus.Checked = True
@@ -391,11 +392,11 @@ Public Class Form1
     End Sub
 
     Private Sub MnuSoundAn_Click(sender As Object, e As EventArgs) Handles MnuSoundAn.Click
-        SoundEinstellungen()
+        If Not MnuSoundAn.Checked Then SoundEinstellungen()
     End Sub
 
     Private Sub MnuSoundAus_Click(sender As Object, e As EventArgs) Handles MnuSoundAus.Click
-        SoundEinstellungen()
+        If Not MnuSoundAus.Checked Then SoundEinstellungen()
     End Sub
 
     Private Sub MnuSpielAnleitung_Click(sender As Object, e As EventArgs) Handles MnuSpielAnleitung.Click

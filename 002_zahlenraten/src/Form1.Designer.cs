@@ -114,9 +114,15 @@ namespace zahlen_raten
             GroupBox1.Controls.Add(CmdZ2);
             GroupBox1.Controls.Add(CmdZ4);
             GroupBox1.Controls.Add(CmdZ3);
+            GroupBox1.Controls.Add(CmdZ5);
+            GroupBox1.Controls.Add(CmdZ6);
+            GroupBox1.Controls.Add(CmdZ7);
+            GroupBox1.Controls.Add(CmdZ8);
+            GroupBox1.Controls.Add(CmdZ9);
+            GroupBox1.Controls.Add(CmdCE);
             GroupBox1.Location = new global::System.Drawing.Point(24, 80);
             GroupBox1.Name = "GroupBox1";
-            GroupBox1.Size = new global::System.Drawing.Size(200, 64);
+            GroupBox1.Size = new global::System.Drawing.Size(368, 64);
             GroupBox1.TabIndex = 19;
             GroupBox1.TabStop = false;
             // 
@@ -124,7 +130,7 @@ namespace zahlen_raten
             // 
             CmdZ0.BackColor = global::System.Drawing.Color.White;
             CmdZ0.Cursor = global::System.Windows.Forms.Cursors.Hand;
-            CmdZ0.Location = new global::System.Drawing.Point(168, 16);
+            CmdZ0.Location = new global::System.Drawing.Point(336, 16);
             CmdZ0.Name = "CmdZ0";
             CmdZ0.Size = new global::System.Drawing.Size(24, 32);
             CmdZ0.TabIndex = 25;
@@ -313,6 +319,8 @@ namespace zahlen_raten
             Controls.Add(TxtEingabe);
             Controls.Add(CmdRichtig);
             Controls.Add(LblZufall);
+            Controls.Add(CmdNeu);
+            Controls.Add(LblInfo);
             Font = new global::System.Drawing.Font("Microsoft Sans Serif", 17.25F, global::System.Drawing.FontStyle.Bold, global::System.Drawing.GraphicsUnit.Point, 1);
             FormBorderStyle = global::System.Windows.Forms.FormBorderStyle.Fixed3D;
             Location = new global::System.Drawing.Point(8, 39);

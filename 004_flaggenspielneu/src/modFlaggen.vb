@@ -24,7 +24,10 @@ Module modFlaggen
             intBildFeldPosition(A) = A
         Next A
         '  Flaggen ins Array schieben
-        BildNr.Add(CInt(Math.Ceiling(Rnd() * ZeichneBilder.Count))) ' Die Rnd() kann nie  die genaue 1 annehmen, deshalb runden auf das Obere.
+        BildNr.Clear()
+        For A = 0 To ZeichneBilder.Count - 1
+            BildNr.Add(CInt(Int(Rnd() * ZeichneBilder.Count) + 1)) ' Rnd() liegt von 0 bis unter 1: abrunden und 1 addieren gibt 1 bis ZeichneBilder.Count.
+        Next A
         If BildNr(0) = 4 Then BildNr(0) = 1
     End Sub
 
