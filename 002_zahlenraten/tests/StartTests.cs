@@ -10,7 +10,7 @@ namespace zahlen_raten.Tests
         public void Main_oeffnet_Form1_als_Hauptfenster()
         {
             Form geoeffnet = null;
-            bool blnAllesDa = false, blnUeberlappt = true;
+            bool allesDa = false, ueberlappt = true;
             var uhr = new Timer { Interval = 200 };
             uhr.Tick += (sender, e) =>
             {
@@ -20,17 +20,17 @@ namespace zahlen_raten.Tests
                 {
                     // Every key, C, Neu and the info line lie inside the window, none hidden by another key.
                     Control[] tasten = { frm.CmdZ0, frm.CmdZ1, frm.CmdZ2, frm.CmdZ3, frm.CmdZ4, frm.CmdZ5, frm.CmdZ6, frm.CmdZ7, frm.CmdZ8, frm.CmdZ9, frm.CmdCE };
-                    blnAllesDa = tasten.Concat(new Control[] { frm.CmdNeu, frm.LblInfo })
+                    allesDa = tasten.Concat(new Control[] { frm.CmdNeu, frm.LblInfo })
                         .All(c => frm.Contains(c) && c.Parent.ClientRectangle.Contains(c.Bounds));
-                    blnUeberlappt = tasten.Any(a => tasten.Any(b => a != b && a.Bounds.IntersectsWith(b.Bounds)));
+                    ueberlappt = tasten.Any(a => tasten.Any(b => a != b && a.Bounds.IntersectsWith(b.Bounds)));
                 }
                 geoeffnet?.Close();
             };
             uhr.Start();
             Program.Main(new string[0]);
             Assert.IsType<Form1>(geoeffnet);
-            Assert.True(blnAllesDa);
-            Assert.False(blnUeberlappt);
+            Assert.True(allesDa);
+            Assert.False(ueberlappt);
         }
     }
 }
