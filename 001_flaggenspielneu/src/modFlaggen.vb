@@ -15,7 +15,7 @@ Module modFlaggen
     Public intBildFeldPosition(23) As Integer
     Public booGesperrt(23) As Boolean
     Public booGezogen(23) As Boolean
-    Private intRandom As New Random
+    Private objZufall As New Random
     ''' <summary>
     ''' booGezogen must be cleared first, or Feldnummer would find no free field and loop forever.
     ''' </summary>
@@ -52,7 +52,7 @@ Module modFlaggen
 
         Do
             ' Next(0, 24) excludes 24, giving 0 to 23; retries until an undrawn field comes up.
-            intFeld = intRandom.Next(0, 24)
+            intFeld = objZufall.Next(0, 24)
         Loop While booGezogen(intFeld)
         booGezogen(intFeld) = True
         Feldnummer = intFeld

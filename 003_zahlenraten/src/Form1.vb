@@ -178,9 +178,9 @@ Public Class Form1
 
     Private Sub ErzeugeZufallsZahl()
 
-        Dim randon As New Random
+        Dim objZufall As New Random
         ' The upper bound of Random.Next is exclusive, so 999 + 1 gives numbers from 1 to 999.
-        intZufallsZahl = randon.Next(1, 999 + 1)
+        intZufallsZahl = objZufall.Next(1, 999 + 1)
 
         WerteZuruecksetzen()
         LblInfo.Text = str999
