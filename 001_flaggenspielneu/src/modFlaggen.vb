@@ -51,8 +51,9 @@ Module modFlaggen
         Dim intFeld As Integer
 
         Do
-            ' Next(0, 24) excludes 24, giving 0 to 23; retries until an undrawn field comes up.
-            intFeld = objZufall.Next(0, 24)
+            ' Next excludes its upper bound, so intHoch + 1 gives intTief to intHoch; retries until an
+            ' undrawn field comes up.
+            intFeld = objZufall.Next(intTief, intHoch + 1)
         Loop While booGezogen(intFeld)
         booGezogen(intFeld) = True
         Feldnummer = intFeld
