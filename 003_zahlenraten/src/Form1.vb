@@ -100,11 +100,9 @@ Public Class Form1
 
     Private Sub ErgebnisAnzeigen()
 
-        Dim i As Integer
-        i = Len(strVergleich)
         ' The cap counts characters, not value, so leading zeros use up places: after 0, 0, 7 the
         ' entry is "007" and stops at value 7.
-        If i = 3 Then Exit Sub          'Maximal 3Stellen
+        If Len(strVergleich) = 3 Then Exit Sub          'Maximal 3Stellen
 
         ' strVergleich is never Nothing here because WerteZuruecksetzen sets it to "" at load and
         ' after every guess, and Len of "" is 0.
