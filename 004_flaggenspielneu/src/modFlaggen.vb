@@ -37,7 +37,7 @@ Module modFlaggen
             ' normales Bild
             intFeldNr = intBildFeldPosition(A)
             ' BildNr(A) = 7 loads "Grün7"; a missing resource yields Nothing and blanks the field.
-            CType(ZeichneBilder(intFeldNr), PictureBox).Image = CType(My.Resources.ResourceManager.GetObject(("Grün" & BildNr(A))), System.Drawing.Image)
+            CType(ZeichneBilder(intFeldNr), PictureBox).Image = CType(My.Resources.ResourceManager.GetObject("Grün" & BildNr(A)), System.Drawing.Image)
         Next A
 
     End Sub
@@ -48,7 +48,7 @@ Module modFlaggen
         For A = 0 To 8
             ' normales Bild
             intFeldNr = intBildFeldPosition(A)
-            CType(ZeichneBilder(intFeldNr), PictureBox).Image = CType(My.Resources.ResourceManager.GetObject(("Grün" & BildNr(A))), System.Drawing.Image)
+            CType(ZeichneBilder(intFeldNr), PictureBox).Image = CType(My.Resources.ResourceManager.GetObject("Grün" & BildNr(A)), System.Drawing.Image)
         Next A
     End Sub
 
